@@ -48,4 +48,13 @@ Public Class KeyFrameTests
         Assert.Equal({"Գ"}, rolled)
         Assert.Equal("Գ", frame.Symbol)
     End Sub
+
+    <Fact>
+    Public Sub KeyTooltipsShowAlwaysOnTheKeysThatHaveOne()
+        Dim tip As ToolTip = Member(Key(1), "ToolTipKey")
+        Assert.True(tip.ShowAlways)
+        Assert.Equal("aïp", tip.GetToolTip(Key(1).Controls(0)))
+        Assert.Equal("Բ՚", Key(40).KeyToolTip)
+        Assert.Equal("", Key(4).KeyToolTip)
+    End Sub
 End Class

@@ -18,6 +18,10 @@ Partial Class KeyButton
         Me.uiLblFace = New System.Windows.Forms.Label
         Me.SuspendLayout()
         '
+        'ToolTipKey
+        '
+        Me.ToolTipKey.ShowAlways = True
+        '
         'uiLblFace
         '
         Me.uiLblFace.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
