@@ -6,7 +6,7 @@ Imports System.Reflection
 
 ''' <summary>
 ''' Reaches the private members that the program joins its parts through, and watches what it
-''' hands to the browser.
+''' hands to the browser and to xdotool.
 ''' </summary>
 Module Helpers
     Public Const RegKey = "SOFTWARE\solmeza\uniKode for Armenian\"
@@ -42,23 +42,23 @@ Module Helpers
     End Function
 
     ''' <summary>
-    ''' Puts a browser first on PATH that writes each address it is started with to the file
-    ''' returned.
+    ''' Puts a program of that name first on PATH that writes the arguments of each start, as a
+    ''' line, to the file returned.
     ''' </summary>
-    Function WatchBrowser() As String
+    Function WatchProgram(ByVal name As String) As String
         Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(folder)
         Dim log = Path.Combine(folder, "opened.txt")
-        Dim browser = Path.Combine(folder, "iexplore.exe")
-        File.WriteAllText(browser, "#!/bin/sh" & vbLf & "echo ""$1"" >> '" & log & "'" & vbLf)
-        Process.Start("chmod", "+x " & browser).WaitForExit()
+        Dim program = Path.Combine(folder, name)
+        File.WriteAllText(program, "#!/bin/sh" & vbLf & "echo ""$*"" >> '" & log & "'" & vbLf)
+        Process.Start("chmod", "+x " & program).WaitForExit()
         File.WriteAllText(log, "")
         Environment.SetEnvironmentVariable("PATH", folder & Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
         Return log
     End Function
 
     ''' <summary>
-    ''' The addresses opened so far, once at least the given number has come or two seconds passed.
+    ''' The lines written so far, once at least the given number has come or two seconds passed.
     ''' </summary>
     Function Opened(ByVal log As String, ByVal count As Integer) As String()
         Dim lines = File.ReadAllLines(log)

@@ -6,7 +6,7 @@ Public Class MainFormTests
     <Fact>
     Public Sub FirstStartWritesDefaultsAndOpensTheThankYouPageOnce()
         FreshRegistry()
-        Dim log = WatchBrowser()
+        Dim log = WatchProgram("iexplore.exe")
         Using form As New MainForm
             form.Show()
         End Using
@@ -25,7 +25,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub LinksOpenTheirPages()
-        Dim log = WatchBrowser()
+        Dim log = WatchProgram("iexplore.exe")
         Using form As New MainForm
             CallPrivate(form, "uiLblInternet_LinkClicked", Nothing, Nothing)
             CallPrivate(form, "uiLinkLabel_TV_LinkClicked", Nothing, Nothing)
@@ -35,6 +35,21 @@ Public Class MainFormTests
         Dim pages = Opened(log, 3)
         Array.Sort(pages)
         Assert.Equal({"http://solmeza.com/armenia/armenian_radio.html", "http://solmeza.com/armenia/armenian_tv.html", "http://solmeza.com/armenia/index.html"}, pages)
+    End Sub
+
+    <Fact>
+    Public Sub SendItTypesKeysAndLabelsThroughXdotoolInOrder()
+        FreshRegistry()
+        Dim log = WatchProgram("xdotool")
+        Using form As New MainForm
+            form.Show()
+            ClickFace(Member(Member(form, "aKeyFrame"), "KeyButton1"))
+            For Each label In {"uiLblButEnter", "uiLblButSpace", "uiLblButBack"}
+                CallPrivate(form, "uiLbl_Click", Member(form, label), EventArgs.Empty)
+            Next
+            ClickFace(Member(form, "Keybutton_ArmenianPoint"))
+        End Using
+        Assert.Equal({"type -- ա", "key Return", "type --  ", "key BackSpace", "type -- ։"}, Opened(log, 5))
     End Sub
 
     <Fact>
