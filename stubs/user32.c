@@ -1,8 +1,9 @@
 /* Stand-in for Windows' user32.dll, for running uniKode off Windows (Linux, Mono).
- * Only the four calls that MainForm declares, with the widths it declares them with:
- * Integer (%) is 32-bit, Long (&) is 64-bit. There is no other window system to drive here, so
+ * Only the four calls that MainForm declares, with the native widths it declares them with:
+ * Integer (%) is 32-bit, IntPtr is pointer-sized. There is no other window system to drive here, so
  * the foreground window is just the last handle handed in, and keystrokes are written to stderr.
  * Built by uniKode.vbproj into libuser32.so beside uniKode.exe, where Mono looks first. */
+#include <stdint.h>
 #include <stdio.h>
 
 static int foreground = 0;
@@ -26,8 +27,7 @@ int BringWindowToTop(int hWnd)
     return 1;
 }
 
-long long keybd_event(unsigned char bVk, unsigned char bScan, long long dwFlags, long long dwExtraInfo)
+void keybd_event(unsigned char bVk, unsigned char bScan, unsigned int dwFlags, uintptr_t dwExtraInfo)
 {
     fprintf(stderr, "user32: keybd_event %02X %s\n", bVk, (dwFlags & 2) ? "up" : "down");
-    return 0;
 }

@@ -27,7 +27,7 @@ Partial Public Class MainForm
     Private Declare Function BringWindowToTop% Lib "user32" (ByVal hWnd%)
     Private Declare Function GetForegroundWindow% Lib "user32" ()
     Private Declare Function SetForegroundWindow% Lib "user32" (ByVal hWnd%)
-    Public Declare Function keybd_event& Lib "user32" (ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As Long, ByVal dwExtraInfo As Long)
+    Public Declare Sub keybd_event Lib "user32" (ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As Integer, ByVal dwExtraInfo As IntPtr)
 
     Const KEYEVENTF_KEYUP = &H2
     Const VK_CONTROL = &H11
