@@ -48,8 +48,12 @@ Public Class MainFormTests
                 CallPrivate(form, "uiLbl_Click", Member(form, label), EventArgs.Empty)
             Next
             ClickFace(Member(form, "Keybutton_ArmenianPoint"))
+            ' The "։" that the key shows is a box on top of it: a click on it sends "։" once.
+            Dim box = Member(form, "uiTextBoxArmenianPoint")
+            CallPrivate(box, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 3, 3, 0))
+            CallPrivate(box, "OnClick", EventArgs.Empty)
         End Using
-        Assert.Equal({"type -- ա", "key Return", "type --  ", "key BackSpace", "type -- ։"}, Opened(log, 5))
+        Assert.Equal({"type -- ա", "key Return", "type --  ", "key BackSpace", "type -- ։", "type -- ։"}, Opened(log, 6))
     End Sub
 
     <Fact>

@@ -118,8 +118,8 @@ Partial Public Class MainForm
     End Sub
     Private Sub uiLbl_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles uiLblButEnter.Click, uiLblButSpace.Click, uiLblButBack.Click, uiLblDot.Click, uiLblKoma.Click, uiDotExclam.Click, uiLbl2Dot.Click, uiLblQuestion.Click, uiLblKomaDot.Click, uiTextBoxArmenianPoint.Click
         ' Clicks send only in click mode. In hover mode, MouseHover sends instead, so a key is not
-        ' sent twice.
-        If aKeyFrame.RollOverSensitive = False Then
+        ' sent twice. The "։" box sends on MouseDown in both modes, so its click sends nothing more.
+        If aKeyFrame.RollOverSensitive = False And sender IsNot uiTextBoxArmenianPoint Then
             MySendKey(sender.text)
         End If
 
