@@ -4,11 +4,7 @@
 ''' </summary>
 Public Class KeyFrame_Armenian
     Dim mCharakter As String = ""
-    ''' <summary>
-    ''' Declared without a type, so it holds an Object. Reads go through CType to get a Boolean
-    ''' back.
-    ''' </summary>
-    Dim mRollOverSensitive = False
+    Dim mRollOverSensitive As Boolean = False
     ''' <summary>
     ''' Starts as True, so the keyboard first shows capitals.
     ''' </summary>
@@ -47,7 +43,7 @@ Public Class KeyFrame_Armenian
 
     Public Property RollOverSensitive() As Boolean
         Get
-            Return CType(mRollOverSensitive, Boolean)
+            Return mRollOverSensitive
         End Get
         Set(ByVal Value As Boolean)
             mRollOverSensitive = Value
@@ -55,7 +51,7 @@ Public Class KeyFrame_Armenian
             ' other control added to this frame makes the setter throw InvalidCastException.
             Dim ctrl As KeyButton.KeyButton
             For Each ctrl In Me.Controls
-                ctrl.RollOverSensitive = CType(mRollOverSensitive, Boolean)
+                ctrl.RollOverSensitive = mRollOverSensitive
             Next
         End Set
     End Property
