@@ -27,7 +27,7 @@ Public Class MainFormTests
     Public Sub LinksOpenTheirPages()
         Dim log = WatchProgram("iexplore.exe")
         Using form As New MainForm
-            CallPrivate(form, "uiLblInternet_LinkClicked", Nothing, Nothing)
+            CallPrivate(form, "uiLblVersion_LinkClicked", Nothing, Nothing)
             CallPrivate(form, "uiLinkLabel_TV_LinkClicked", Nothing, Nothing)
             CallPrivate(form, "uiLinkLabel_Radio_LinkClicked", Nothing, Nothing)
         End Using

@@ -66,7 +66,7 @@ Partial Public Class MainForm
         MyBase.WndProc(m)
 
     End Sub
-    Private Sub uiLblInternet_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles uiLblVersion.LinkClicked
+    Private Sub uiLblVersion_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles uiLblVersion.LinkClicked
         Process.Start("iexplore.exe", "http://solmeza.com/armenia/index.html")
     End Sub
 
