@@ -190,9 +190,9 @@ Partial Public Class MainForm
         System.Windows.Forms.Clipboard.SetDataObject(Text)
         ' The clipboard must hold the text before the keystrokes. Ctrl goes down before V so the
         ' target sees Ctrl+V and pastes. This replaces whatever the clipboard held.
-        keybd_event(VK_CONTROL, 0, 0&, 0&)
-        keybd_event(VK_V, 0, 0&, 0&)
-        keybd_event(VK_CONTROL, 0, KEYEVENTF_KEYUP, 0&)
+        keybd_event(VK_CONTROL, 0, 0, 0)
+        keybd_event(VK_V, 0, 0, 0)
+        keybd_event(VK_CONTROL, 0, KEYEVENTF_KEYUP, 0)
         keybd_event(VK_V, 0, KEYEVENTF_KEYUP, 0)
 
     End Sub
